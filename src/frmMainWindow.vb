@@ -168,6 +168,13 @@ Partial Friend Class frmMainWindow
         objAssy = Nothing
         Me.Icon = mIconNormal
 
+        '--Title Bar Captions--
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmMainWindow))
+        mstrBarCaption = resources.GetString("$this.Text")
+        mstrCaptionBell1st = resources.GetString("strCaptionBell1st")
+        mstrCaptionBell2nd = resources.GetString("strCaptionBell2nd")
+        mstrCaptionBellFinish = resources.GetString("strCaptionBellFinish")
+
         '--Ring Sound Files--
         mptrBellSound1st = LoadFileToHGlobal(SOUND_FILE_BELL_1ST)
         mptrBellSound2nd = LoadFileToHGlobal(SOUND_FILE_BELL_2ND)
