@@ -74,4 +74,72 @@ Public Class MainWindowTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ARestoredTotalRingsOnlyTheLatestBellItPassed()
+        StoreSettings("650")
+        Dim frm As Form = Open()
+        Try
+            Pump(300)
+            Assert.Same(Field(frm, "mIconGreen"), frm.Icon)
+            Assert.Equal(Color.Gray.ToArgb(), BarColourAt(frm, 0.25F))
+            Assert.Equal(Color.Green.ToArgb(), BarColourAt(frm, 0.52F))
+            Assert.False(Ctl(frm, "cmdSoundStop").Enabled)
+        Finally
+            frm.Close()
+        End Try
+        StoreSettings("1300")
+        frm = Open()
+        Try
+            Pump(300)
+            Assert.Same(Field(frm, "mIconRed"), frm.Icon)
+            Assert.Equal(Color.Red.ToArgb(), BarColourAt(frm, 0.25F))
+            Assert.True(Ctl(frm, "cmdSoundStop").Enabled)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SoundStopDisablesItselfAndFocusesStart()
+        StoreSettings("1300")
+        Dim frm As Form = Open()
+        Try
+            Pump(300)
+            Click(frm, "cmdSoundStop")
+            Assert.False(Ctl(frm, "cmdSoundStop").Enabled)
+            Assert.True(Ctl(frm, "cmdStart").Focused)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClosingStoresTheSettingsThatTheNextStartRestores()
+        StoreSettings("0", "1", "2", "3")
+        Dim frm As Form = Open()
+        Click(frm, "cmdStart")
+        Pump(1500)
+        Click(frm, "cmdStop")
+        frm.Close()
+        Assert.Equal("1", StoredSetting("Duration", "Total"))
+        Assert.Equal(New Object() {"1", "2", "3"}, New Object() {StoredSetting("Bell", "1"), StoredSetting("Bell", "2"), StoredSetting("Bell", "3")})
+        frm = Open()
+        Try
+            Assert.Equal("00:00:01", Ctl(frm, "lblTotalDuration").Text)
+            Assert.True(Ctl(frm, "cmdReset").Enabled)
+            Assert.Equal("TimeKeeper  1st bell 1  2nd bell 2  Finish 3  ", frm.Text)
+        Finally
+            frm.Close()
+        End Try
+        StoreSettings("86401")
+        frm = Open()
+        Try
+            Pump(300)
+            Assert.Equal("00:00:00", Ctl(frm, "lblTotalDuration").Text)
+            Assert.False(Ctl(frm, "cmdReset").Enabled)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
 End Class

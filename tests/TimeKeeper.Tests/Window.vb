@@ -29,6 +29,9 @@ Friend Module Window
     ''' Shows a new main window from the output folder, where the WAV files are read.
     ''' </summary>
     Friend Function Open() As Form
+        ' An exception in an event handler fails the test, instead of opening Mono's error dialog.
+        RemoveHandler Application.ThreadException, AddressOf Rethrow
+        AddHandler Application.ThreadException, AddressOf Rethrow
         Dim objAssy As Assembly = Assembly.Load("TimeKeeper")
         Environment.CurrentDirectory = IO.Path.GetDirectoryName(objAssy.Location)
         Dim frm As Form = CType(Activator.CreateInstance(objAssy.GetType("TimeKeeper.frmMainWindow")), Form)
@@ -36,6 +39,10 @@ Friend Module Window
         Pump(100)
         Return frm
     End Function
+
+    Private Sub Rethrow(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Throw New InvalidOperationException(e.Exception.Message, e.Exception)
+    End Sub
 
     ''' <summary>
     ''' Runs the message loop for a while, so that Timer1 ticks and the window paints.
@@ -68,6 +75,17 @@ Friend Module Window
         CType(frm.Controls(strButton), Button).PerformClick()
         Application.DoEvents()
         Return frm
+    End Function
+
+    ''' <summary>
+    ''' The progress bar's colour at a fraction of its width, as its Paint handler draws it.
+    ''' </summary>
+    Friend Function BarColourAt(ByVal frm As Form, ByVal sngFraction As Single) As Integer
+        Dim pic As Control = Ctl(frm, "picProgress")
+        Using bmp As New Bitmap(pic.Width, pic.Height)
+            pic.DrawToBitmap(bmp, New Rectangle(0, 0, pic.Width, pic.Height))
+            Return bmp.GetPixel(CInt(pic.Width * sngFraction), pic.Height \ 2).ToArgb()
+        End Using
     End Function
 
     Friend Function Field(ByVal frm As Form, ByVal strName As String) As Object
