@@ -88,6 +88,20 @@ Friend Module Window
         End Using
     End Function
 
+    ''' <summary>
+    ''' Presses a button that opens a modal window, and runs the steps on that window once it shows.
+    ''' </summary>
+    Friend Sub ClickToModal(ByVal frm As Form, ByVal strButton As String, ByVal actModal As Action(Of Form))
+        Dim tmrModal As New Timer With {.Interval = 500}
+        AddHandler tmrModal.Tick, Sub()
+                                      tmrModal.Stop()
+                                      actModal(Application.OpenForms(Application.OpenForms.Count - 1))
+                                  End Sub
+        tmrModal.Start()
+        Click(frm, strButton)
+        tmrModal.Dispose()
+    End Sub
+
     Friend Function Field(ByVal frm As Form, ByVal strName As String) As Object
         Return frm.GetType().GetField(strName, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm)
     End Function
