@@ -22,14 +22,14 @@ Public Class MainWindowTests
         Dim frm As Form = Open()
         Try
             Click(frm, "cmdStart")
-            Pump(1500)
+            Pump(1200)
             Click(frm, "cmdStop")
             Dim strFirst As String = Ctl(frm, "lblTotalDuration").Text
             Assert.Equal("00:00:01", strFirst)
             Pump(1000)
             Assert.Equal(strFirst, Ctl(frm, "lblTotalDuration").Text)
             Click(frm, "cmdStart")
-            Pump(1500)
+            Pump(1200)
             Click(frm, "cmdStop")
             Assert.True(String.Compare(Ctl(frm, "lblTotalDuration").Text, "00:00:02") >= 0)
         Finally
@@ -118,7 +118,7 @@ Public Class MainWindowTests
         StoreSettings("0", "1", "2", "3")
         Dim frm As Form = Open()
         Click(frm, "cmdStart")
-        Pump(1500)
+        Pump(1200)
         Click(frm, "cmdStop")
         frm.Close()
         Assert.Equal("1", StoredSetting("Duration", "Total"))

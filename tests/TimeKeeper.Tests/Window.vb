@@ -56,9 +56,9 @@ Friend Module Window
     End Sub
 
     ''' <summary>
-    ''' Minimises the window as a window manager would. Xvfb has none to report the iconified state
-    ''' back to Mono, so the state that Mono reads for WindowState is set here, and the resize that
-    ''' minimising raises is raised.
+    ''' Minimises the window as a window manager would. Mono does not read an iconified state back
+    ''' from the window manager under Xvfb, so the state that it reads for WindowState is set here,
+    ''' and the resize that minimising raises is raised.
     ''' </summary>
     Friend Sub Minimise(ByVal frm As Form)
         Dim typHwnd As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")
@@ -71,11 +71,10 @@ Friend Module Window
         Return frm.Controls(strName)
     End Function
 
-    Friend Function Click(ByVal frm As Form, ByVal strButton As String) As Form
+    Friend Sub Click(ByVal frm As Form, ByVal strButton As String)
         CType(frm.Controls(strButton), Button).PerformClick()
         Application.DoEvents()
-        Return frm
-    End Function
+    End Sub
 
     ''' <summary>
     ''' The progress bar's colour at a fraction of its width, as its Paint handler draws it.
