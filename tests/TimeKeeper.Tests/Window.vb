@@ -72,7 +72,7 @@ Friend Module Window
     End Function
 
     Friend Sub Click(ByVal frm As Form, ByVal strButton As String)
-        CType(frm.Controls(strButton), Button).PerformClick()
+        CType(Ctl(frm, strButton), Button).PerformClick()
         Application.DoEvents()
     End Sub
 
