@@ -78,7 +78,6 @@ Partial Friend Class frmTimeSet
         Me.cmdOK.BackColor = System.Drawing.SystemColors.Control
         Me.cmdOK.BackgroundImage = CType(resources.GetObject("cmdOK.BackgroundImage"), System.Drawing.Image)
         Me.cmdOK.Cursor = System.Windows.Forms.Cursors.Default
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Dock = CType(resources.GetObject("cmdOK.Dock"), System.Windows.Forms.DockStyle)
         Me.cmdOK.Enabled = CType(resources.GetObject("cmdOK.Enabled"), Boolean)
         Me.cmdOK.FlatStyle = CType(resources.GetObject("cmdOK.FlatStyle"), System.Windows.Forms.FlatStyle)

@@ -23,11 +23,11 @@ Partial Friend Class frmTimeSet
 			Time1stBell = CInt(txtBell1st.Text) * CONV_SEC_MIN
 			Time2ndBell = CInt(txtBell2nd.Text) * CONV_SEC_MIN
 			TimeFinish = CInt(txtBellFinish.Text) * CONV_SEC_MIN
+			Me.DialogResult = System.Windows.Forms.DialogResult.OK
 		Else
 			MessageBox.Show(mLocRM.GetString("strInputErrorPrompt"), mLocRM.GetString("strInputErrorTitle"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 			
-			' Setting None cancels the close that cmdOK's OK result would cause, so the dialog
-			' stays open for correction.
+			' cmdOK has no DialogResult of its own: with None the dialog stays open for correction.
 			Me.DialogResult = System.Windows.Forms.DialogResult.None
 		End If
 		

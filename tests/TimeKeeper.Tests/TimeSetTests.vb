@@ -46,7 +46,7 @@ Public Class TimeSetTests
         StoreSettings(Nothing)
         Dim frm As Form = Open()
         Dim strBox As String = Nothing
-        Dim blnStays As Boolean
+        Dim strKept As String = Nothing
         Dim strTyped As String = Nothing
         Try
             ClickToModal(frm, "cmdSetting", Sub(dlg)
@@ -59,13 +59,17 @@ Public Class TimeSetTests
                                                                                strBox = box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box))
                                                                                box.Close()
                                                                            End Sub)
-                                                blnStays = dlg.Visible
-                                                Click(dlg, "cmdCancel")
+                                            End Sub,
+                                            Sub(dlg)
+                                                ' Runs only if the dialog's loop has left it open.
+                                                strKept = BellTexts(dlg)
+                                                EnterBells(dlg, "1", "2", "3")
+                                                Click(dlg, "cmdOK")
                                             End Sub)
             Assert.Equal("7", strTyped)
             Assert.Equal("Input Error: The bell times must keep their order: 1st bell <= 2nd bell <= finish.", strBox)
-            Assert.True(blnStays)
-            Assert.Equal(New Integer() {600, 900, 1200}, BellSeconds(frm))
+            Assert.Equal("5 2 3", strKept)
+            Assert.Equal(New Integer() {60, 120, 180}, BellSeconds(frm))
         Finally
             frm.Close()
         End Try

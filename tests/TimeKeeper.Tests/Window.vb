@@ -88,13 +88,18 @@ Friend Module Window
     End Function
 
     ''' <summary>
-    ''' Presses a button that opens a modal window, and runs the steps on that window once it shows.
+    ''' Presses a button that opens a modal window, and runs the steps on the topmost window once it
+    ''' shows, each in a tick of its own: between them the modal window's message loop runs, and
+    ''' closes the window if it is closing. A step after such a close is not run.
     ''' </summary>
-    Friend Sub ClickToModal(ByVal frm As Form, ByVal strButton As String, ByVal actModal As Action(Of Form))
+    Friend Sub ClickToModal(ByVal frm As Form, ByVal strButton As String, ByVal ParamArray actSteps() As Action(Of Form))
+        Dim intStep As Integer = 0
         Dim tmrModal As New Timer With {.Interval = 500}
         AddHandler tmrModal.Tick, Sub()
                                       tmrModal.Stop()
-                                      actModal(Application.OpenForms(Application.OpenForms.Count - 1))
+                                      actSteps(intStep)(Application.OpenForms(Application.OpenForms.Count - 1))
+                                      intStep += 1
+                                      If intStep < actSteps.Length Then tmrModal.Start()
                                   End Sub
         tmrModal.Start()
         Click(frm, strButton)
