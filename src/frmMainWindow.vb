@@ -144,6 +144,7 @@ Partial Friend Class frmMainWindow
             objDuration = objAppKey.OpenSubKey(SEC_DURATION)
             ' The stored total is in seconds and becomes the base of the first run.
             msngLastDuration = CType(objDuration.GetValue(KEY_TOTAL_DURATION, "0"), Single)
+            objDuration.Close()
             objDuration = Nothing
             Dim objBell As Microsoft.Win32.RegistryKey
             objBell = objAppKey.OpenSubKey(SEC_BELL)
@@ -151,6 +152,7 @@ Partial Friend Class frmMainWindow
             mintTime1stBell = CType(objBell.GetValue(KEY_BELL_1ST, BELL_1ST), Integer) * CONV_SEC_MIN
             mintTime2ndBell = CType(objBell.GetValue(KEY_BELL_2ND, BELL_2ND), Integer) * CONV_SEC_MIN
             mintTimeFinish = CType(objBell.GetValue(KEY_BELL_FINISH, BELL_FINISH), Integer) * CONV_SEC_MIN
+            objBell.Close()
             objBell = Nothing
             objAppKey.Close()
         End If
@@ -272,12 +274,16 @@ Partial Friend Class frmMainWindow
                 .Height = CType((.Width \ 6), Integer)
             End If
             .Left = (Me.ClientRectangle.Width \ 2) - (.Width \ 2)
+            Dim objOldFont As Font = .Font
             .Font = New Font(.Font.FontFamily, CType((.Height * 0.65F), Single), FontStyle.Bold)
+            objOldFont.Dispose()
         End With
 
         With Me.lblTotalDuration
             ' The total uses the same font size as the clock.
+            Dim objOldFont As Font = .Font
             .Font = New Font(.Font.FontFamily, Me.lblCurrentTime.Font.Size, FontStyle.Bold)
+            objOldFont.Dispose()
             .Top = CType((((Me.cmdStart.Top + Me.cmdStart.Height) + Me.cmdSoundStop.Top) \ 2), Integer) - (.Height \ 2)
             .Left = (Me.ClientRectangle.Width \ 2) - (.Width \ 2)
         End With
@@ -307,6 +313,7 @@ Partial Friend Class frmMainWindow
         ' The total is saved as whole seconds, and converting a Single to Integer rounds to
         ' nearest, e.g. 125.6 is saved as 126.
         objDuration.SetValue(KEY_TOTAL_DURATION, CType(msngTotalDuration, Integer).ToString)
+        objDuration.Close()
         objDuration = Nothing
         Dim objBell As Microsoft.Win32.RegistryKey
         objBell = objAppKey.CreateSubKey(SEC_BELL)
@@ -314,6 +321,7 @@ Partial Friend Class frmMainWindow
         objBell.SetValue(KEY_BELL_1ST, CType((mintTime1stBell \ CONV_SEC_MIN), Integer).ToString)
         objBell.SetValue(KEY_BELL_2ND, CType((mintTime2ndBell \ CONV_SEC_MIN), Integer).ToString)
         objBell.SetValue(KEY_BELL_FINISH, CType((mintTimeFinish \ CONV_SEC_MIN), Integer).ToString)
+        objBell.Close()
         objBell = Nothing
         objAppKey.Close()
 
@@ -622,10 +630,10 @@ Partial Friend Class frmMainWindow
         Dim sngScale As Single
         sngScale = CType((CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)), Single)
         Dim intEndPos1st As Integer
-        intEndPos1st = CType(Me.mintTime1stBell * sngScale, Integer)
-        If Me.mintTime1stBell = 0 Then
+        If Me.mintTime1stBell = 0 Or Me.mintTimeFinish = 0 Then
             Exit Sub
         End If
+        intEndPos1st = CType(Me.mintTime1stBell * sngScale, Integer)
         Dim objBrush As SolidBrush
         objBrush = New SolidBrush(Color.Green)
         If mblnIsFinished = True Then
@@ -650,10 +658,10 @@ Partial Friend Class frmMainWindow
         Dim sngScale As Single
         sngScale = CType((CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)), Single)
         Dim intEndPos2nd As Integer
-        intEndPos2nd = CType(Me.mintTime2ndBell * sngScale, Integer)
-        If Me.mintTime2ndBell = 0 Then
+        If Me.mintTime2ndBell = 0 Or Me.mintTimeFinish = 0 Then
             Exit Sub
         End If
+        intEndPos2nd = CType(Me.mintTime2ndBell * sngScale, Integer)
         Dim objBrush As SolidBrush
         objBrush = New SolidBrush(Color.Yellow)
         If mblnIsFinished = True Then
@@ -686,7 +694,7 @@ Partial Friend Class frmMainWindow
     Private Function LoadFileToHGlobal(ByVal strFileName As String) As IntPtr
 
         Dim objFileSteam As FileStream
-        objFileSteam = New FileStream(strFileName, FileMode.Open)
+        objFileSteam = New FileStream(strFileName, FileMode.Open, FileAccess.Read)
         Dim bytFile(CType(objFileSteam.Length, Integer) - 1) As Byte
         objFileSteam.Read(bytFile, 0, CType(objFileSteam.Length, Integer))
         objFileSteam.Close()

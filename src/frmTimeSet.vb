@@ -17,8 +17,8 @@ Partial Friend Class frmTimeSet
 	Private Const CONV_SEC_MIN As Integer = 60
 	
 	Private Sub cmdOK_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-		' Equal times pass; each must not exceed the next.
-		If CInt(txtBell1st.Text) <= CInt(txtBell2nd.Text) And CInt(txtBell2nd.Text) <= CInt(txtBellFinish.Text) Then
+		' Equal times pass; each must not exceed the next. An empty box is an input error too.
+		If IsNumeric(txtBell1st.Text) AndAlso IsNumeric(txtBell2nd.Text) AndAlso IsNumeric(txtBellFinish.Text) AndAlso (CInt(txtBell1st.Text) <= CInt(txtBell2nd.Text) And CInt(txtBell2nd.Text) <= CInt(txtBellFinish.Text)) Then
 			' Minutes to seconds, e.g. 5 becomes 300.
 			Time1stBell = CInt(txtBell1st.Text) * CONV_SEC_MIN
 			Time2ndBell = CInt(txtBell2nd.Text) * CONV_SEC_MIN

@@ -14,6 +14,11 @@ Public Class MainWindowTests
         Finally
             frm.Close()
         End Try
+        ' Sound files that may only be read still load. Root may write a read-only file, so the
+        ' file is held open for reading only, which refuses a writer in the same way.
+        Using objReader As New IO.FileStream("Bell1st.wav", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+            Open().Close()
+        End Using
     End Sub
 
     <Fact>
@@ -94,6 +99,15 @@ Public Class MainWindowTests
             Assert.Same(Field(frm, "mIconRed"), frm.Icon)
             Assert.Equal(Color.Red.ToArgb(), BarColourAt(frm, 0.25F))
             Assert.True(Ctl(frm, "cmdSoundStop").Enabled)
+        Finally
+            frm.Close()
+        End Try
+        ' Bells all set to zero ring nothing, and the bar still paints.
+        StoreSettings("0", "0", "0", "0")
+        frm = Open()
+        Try
+            Pump(300)
+            Assert.Same(Field(frm, "mIconNormal"), frm.Icon)
         Finally
             frm.Close()
         End Try

@@ -48,6 +48,7 @@ Public Class TimeSetTests
         Dim strBox As String = Nothing
         Dim strKept As String = Nothing
         Dim strTyped As String = Nothing
+        Dim strEmptyBox As String = Nothing
         Try
             ClickToModal(frm, "cmdSetting", Sub(dlg)
                                                 SendKeys.SendWait("x")
@@ -63,12 +64,20 @@ Public Class TimeSetTests
                                             Sub(dlg)
                                                 ' Runs only if the dialog's loop has left it open.
                                                 strKept = BellTexts(dlg)
+                                                EnterBells(dlg, "", "2", "3")
+                                                ClickToModal(dlg, "cmdOK", Sub(box)
+                                                                               strEmptyBox = box.Text
+                                                                               box.Close()
+                                                                           End Sub)
+                                            End Sub,
+                                            Sub(dlg)
                                                 EnterBells(dlg, "1", "2", "3")
                                                 Click(dlg, "cmdOK")
                                             End Sub)
             Assert.Equal("7", strTyped)
             Assert.Equal("Input Error: The bell times must keep their order: 1st bell <= 2nd bell <= finish.", strBox)
             Assert.Equal("5 2 3", strKept)
+            Assert.Equal("Input Error", strEmptyBox)
             Assert.Equal(New Integer() {60, 120, 180}, BellSeconds(frm))
         Finally
             frm.Close()
