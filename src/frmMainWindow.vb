@@ -693,11 +693,11 @@ Partial Friend Class frmMainWindow
     ''' </summary>
     Private Function LoadFileToHGlobal(ByVal strFileName As String) As IntPtr
 
-        Dim objFileSteam As FileStream
-        objFileSteam = New FileStream(strFileName, FileMode.Open, FileAccess.Read)
-        Dim bytFile(CType(objFileSteam.Length, Integer) - 1) As Byte
-        objFileSteam.Read(bytFile, 0, CType(objFileSteam.Length, Integer))
-        objFileSteam.Close()
+        Dim objFileStream As FileStream
+        objFileStream = New FileStream(strFileName, FileMode.Open, FileAccess.Read)
+        Dim bytFile(CType(objFileStream.Length, Integer) - 1) As Byte
+        objFileStream.Read(bytFile, 0, CType(objFileStream.Length, Integer))
+        objFileStream.Close()
 
         Dim ptrFileData As IntPtr
         ptrFileData = System.Runtime.InteropServices.Marshal.AllocHGlobal(bytFile.Length)
