@@ -219,7 +219,7 @@ Partial Friend Class frmMainWindow
         ' buttons at left 4, 104, 204 and 304, top 87.
         intHeightDivision = Me.ClientRectangle.Height \ 3
         Dim intHeight2nd As Integer
-        intHeight2nd = CType((intHeightDivision * 2), Integer)
+        intHeight2nd = intHeightDivision * 2
 
         Dim intWidthDivision As Integer
         intWidthDivision = Me.ClientRectangle.Width \ 4
@@ -234,19 +234,19 @@ Partial Friend Class frmMainWindow
         With Me.cmdStop
             .Top = Me.cmdStart.Top
             .Height = Me.cmdStart.Height
-            .Left = CType((Me.cmdStart.Left + intWidthDivision), Integer)
+            .Left = Me.cmdStart.Left + intWidthDivision
             .Width = Me.cmdStart.Width
         End With
         With Me.cmdReset
             .Top = Me.cmdStart.Top
             .Height = Me.cmdStart.Height
-            .Left = CType((Me.cmdStop.Left + intWidthDivision), Integer)
+            .Left = Me.cmdStop.Left + intWidthDivision
             .Width = Me.cmdStart.Width
         End With
         With Me.cmdSetting
             .Top = Me.cmdStart.Top
             .Height = Me.cmdStart.Height
-            .Left = CType((Me.cmdReset.Left + intWidthDivision), Integer)
+            .Left = Me.cmdReset.Left + intWidthDivision
             .Width = Me.cmdStart.Width
         End With
         With Me.cmdSoundStop
@@ -266,16 +266,16 @@ Partial Friend Class frmMainWindow
 
         With Me.lblCurrentTime
             .Height = intHeightDivision - 13 - 40
-            .Top = (CType((Me.cmdStart.Top \ 2), Integer) - (.Height \ 2))
+            .Top = (Me.cmdStart.Top \ 2) - (.Height \ 2)
             .Width = Me.ClientRectangle.Width - 40
             ' Keeps the clock label at least six times wider than tall so the text fits, and the
             ' font is then sized to 65% of the height.
             If .Width / .Height < 6 Then
-                .Height = CType((.Width \ 6), Integer)
+                .Height = .Width \ 6
             End If
             .Left = (Me.ClientRectangle.Width \ 2) - (.Width \ 2)
             Dim objOldFont As Font = .Font
-            .Font = New Font(.Font.FontFamily, CType((.Height * 0.65F), Single), FontStyle.Bold)
+            .Font = New Font(.Font.FontFamily, .Height * 0.65F, FontStyle.Bold)
             objOldFont.Dispose()
         End With
 
@@ -284,7 +284,7 @@ Partial Friend Class frmMainWindow
             Dim objOldFont As Font = .Font
             .Font = New Font(.Font.FontFamily, Me.lblCurrentTime.Font.Size, FontStyle.Bold)
             objOldFont.Dispose()
-            .Top = CType((((Me.cmdStart.Top + Me.cmdStart.Height) + Me.cmdSoundStop.Top) \ 2), Integer) - (.Height \ 2)
+            .Top = ((Me.cmdStart.Top + Me.cmdStart.Height + Me.cmdSoundStop.Top) \ 2) - (.Height \ 2)
             .Left = (Me.ClientRectangle.Width \ 2) - (.Width \ 2)
         End With
 
@@ -318,9 +318,9 @@ Partial Friend Class frmMainWindow
         Dim objBell As Microsoft.Win32.RegistryKey
         objBell = objAppKey.CreateSubKey(SEC_BELL)
         ' Seconds are turned back into whole minutes, e.g. 900 \ 60 = 15.
-        objBell.SetValue(KEY_BELL_1ST, CType((mintTime1stBell \ CONV_SEC_MIN), Integer).ToString)
-        objBell.SetValue(KEY_BELL_2ND, CType((mintTime2ndBell \ CONV_SEC_MIN), Integer).ToString)
-        objBell.SetValue(KEY_BELL_FINISH, CType((mintTimeFinish \ CONV_SEC_MIN), Integer).ToString)
+        objBell.SetValue(KEY_BELL_1ST, (mintTime1stBell \ CONV_SEC_MIN).ToString)
+        objBell.SetValue(KEY_BELL_2ND, (mintTime2ndBell \ CONV_SEC_MIN).ToString)
+        objBell.SetValue(KEY_BELL_FINISH, (mintTimeFinish \ CONV_SEC_MIN).ToString)
         objBell.Close()
         objBell = Nothing
         objAppKey.Close()
@@ -602,7 +602,7 @@ Partial Friend Class frmMainWindow
         ' Pixels per second of the finish time, e.g. a 400-pixel bar and a 1200 s finish give 1/3
         ' pixel per second, so a 600 s bell sits at 200 pixels. Single division by zero gives
         ' infinity, not an exception, so the check after it still returns first.
-        sngScale = CType((CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)), Single)
+        sngScale = CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)
         If Me.mintTimeFinish = 0 Then
             Exit Sub
         End If
@@ -628,7 +628,7 @@ Partial Friend Class frmMainWindow
 
     Private Sub DisplayProgressGreen(ByVal g As Graphics, ByVal DrawSize As Size)
         Dim sngScale As Single
-        sngScale = CType((CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)), Single)
+        sngScale = CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)
         Dim intEndPos1st As Integer
         If Me.mintTime1stBell = 0 Or Me.mintTimeFinish = 0 Then
             Exit Sub
@@ -656,7 +656,7 @@ Partial Friend Class frmMainWindow
 
     Private Sub DisplayProgressYellow(ByVal g As Graphics, ByVal DrawSize As Size)
         Dim sngScale As Single
-        sngScale = CType((CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)), Single)
+        sngScale = CType(DrawSize.Width, Single) / CType(Me.mintTimeFinish, Single)
         Dim intEndPos2nd As Integer
         If Me.mintTime2ndBell = 0 Or Me.mintTimeFinish = 0 Then
             Exit Sub
