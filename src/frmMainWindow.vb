@@ -293,10 +293,9 @@ Partial Friend Class frmMainWindow
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
         MyBase.OnClosed(e)
 
-        Dim intSoundStopped As Integer
         ' Playback is stopped before the buffers are freed, because an asynchronous sound still
         ' reads from them.
-        intSoundStopped = PlaySound(IntPtr.Zero, IntPtr.Zero, SND_ASYNC)
+        PlaySound(IntPtr.Zero, IntPtr.Zero, SND_ASYNC)
         System.Runtime.InteropServices.Marshal.FreeHGlobal(mptrBellSound1st)
         System.Runtime.InteropServices.Marshal.FreeHGlobal(mptrBellSound2nd)
         System.Runtime.InteropServices.Marshal.FreeHGlobal(mptrBellSoundFinish)
@@ -357,9 +356,8 @@ Partial Friend Class frmMainWindow
 
     Private Sub cmdSoundStop_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles cmdSoundStop.Click
         Me.cmdSoundStop.Enabled = False
-        Dim intSoundStopped As Integer
         ' Stops any sound started by PlaySound, including the looping finish sound.
-        intSoundStopped = PlaySound(IntPtr.Zero, IntPtr.Zero, SND_ASYNC)
+        PlaySound(IntPtr.Zero, IntPtr.Zero, SND_ASYNC)
 
         ' Focus goes to the button that fits the current state: Stop while running, Start after a
         ' reset, Reset when paused.
@@ -554,10 +552,9 @@ Partial Friend Class frmMainWindow
             mblnIs1stBellRang = True
         End If
 
-        Dim intSoundStarted As Integer
         ' SND_MEMORY makes the pointer a whole WAV image in memory, which is read while the sound
         ' plays asynchronously, so the buffer must stay allocated until playback stops.
-        intSoundStarted = PlaySound(mptrBellSound1st, IntPtr.Zero, SND_MEMORY Or SND_ASYNC)
+        PlaySound(mptrBellSound1st, IntPtr.Zero, SND_MEMORY Or SND_ASYNC)
         Me.Icon = mIconGreen
     End Sub
 
@@ -571,8 +568,7 @@ Partial Friend Class frmMainWindow
             mblnIs2ndBellRang = True
         End If
 
-        Dim intSoundStarted As Integer
-        intSoundStarted = PlaySound(mptrBellSound2nd, IntPtr.Zero, SND_MEMORY Or SND_ASYNC)
+        PlaySound(mptrBellSound2nd, IntPtr.Zero, SND_MEMORY Or SND_ASYNC)
         Me.Icon = mIconYellow
     End Sub
 
@@ -587,10 +583,9 @@ Partial Friend Class frmMainWindow
             mblnIsFinished = True
         End If
 
-        Dim intSoundStarted As Integer
         ' SND_LOOP repeats the finish sound until PlaySound is called with a null pointer, which
         ' cmdSoundStop_Click and OnClosed do.
-        intSoundStarted = PlaySound(mptrBellSoundFinish, IntPtr.Zero, SND_MEMORY Or SND_LOOP Or SND_ASYNC)
+        PlaySound(mptrBellSoundFinish, IntPtr.Zero, SND_MEMORY Or SND_LOOP Or SND_ASYNC)
         Me.Icon = mIconRed
         Me.cmdSoundStop.Enabled = True
         ' With focus on the stop button, Enter or Space silences the looping sound.
