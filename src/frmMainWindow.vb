@@ -442,7 +442,7 @@ Partial Friend Class frmMainWindow
 
         ' Runs even when stopped, so a restored total above the limit is cleared on the first
         ' tick.
-        If Me.msngTotalDuration / 3600 > COUNT_UP_LIMIT_H Then
+        If Me.msngTotalDuration / CONV_SEC_HOUR > COUNT_UP_LIMIT_H Then
             CountReset()
         End If
     End Sub
